@@ -7,6 +7,13 @@ Public Class FrmVypocet
 		InitializeComponent()
 
 		'Add any initialization after the InitializeComponent() call
+		' A culture with an empty NaN symbol (Mono's cs-CZ) reads an empty field as NaN instead of
+		' failing; "NaN" keeps the conversion error that the callers of Vypocet catch.
+		If System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NaNSymbol = "" Then
+			Dim Kultura As System.Globalization.CultureInfo = System.Globalization.CultureInfo.CurrentCulture.Clone()
+			Kultura.NumberFormat.NaNSymbol = "NaN"
+			System.Threading.Thread.CurrentThread.CurrentCulture = Kultura
+		End If
 
 	End Sub
 
