@@ -559,7 +559,6 @@ Partial Class FrmVypocet
 		'
 		'CmbClo
 		'
-		Me.CmbClo.ItemHeight = 13
 		Me.CmbClo.Location = New System.Drawing.Point(16, 48)
 		Me.CmbClo.MaxDropDownItems = 5
 		Me.CmbClo.MaxLength = 120
