@@ -52,14 +52,14 @@ Partial Class FrmIzolace
         Me.LvwIzolace.Location = New System.Drawing.Point(8, 8)
         Me.LvwIzolace.MultiSelect = False
         Me.LvwIzolace.Name = "LvwIzolace"
-        Me.LvwIzolace.Size = New System.Drawing.Size(728, 296)
+        Me.LvwIzolace.Size = New System.Drawing.Size(768, 296)
         Me.LvwIzolace.TabIndex = 0
         Me.LvwIzolace.View = System.Windows.Forms.View.Details
         '
         'ColOdev
         '
         Me.ColOdev.Text = "Oděv"
-        Me.ColOdev.Width = 640
+        Me.ColOdev.Width = 680
         '
         'ColIcl
         '
@@ -68,7 +68,7 @@ Partial Class FrmIzolace
         '
         'BtnOK
         '
-        Me.BtnOK.Location = New System.Drawing.Point(648, 312)
+        Me.BtnOK.Location = New System.Drawing.Point(688, 312)
         Me.BtnOK.Name = "BtnOK"
         Me.BtnOK.Size = New System.Drawing.Size(88, 24)
         Me.BtnOK.TabIndex = 1
@@ -78,7 +78,7 @@ Partial Class FrmIzolace
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(744, 344)
+        Me.ClientSize = New System.Drawing.Size(784, 344)
         Me.Controls.Add(Me.BtnOK)
         Me.Controls.Add(Me.LvwIzolace)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
