@@ -20,6 +20,12 @@ Public Class MRTTests
         Ts6 = 18
     End Sub
 
+    Private Sub Rezim(ByVal Cislo As Integer)
+        RdbMRT1 = (Cislo = 1)
+        RdbMRT2 = (Cislo = 2)
+        RdbMRT3 = (Cislo = 3)
+    End Sub
+
     Private Sub Smer(ByVal Cislo As Integer)
         RdbASYM1 = (Cislo = 1)
         RdbASYM2 = (Cislo = 2)
@@ -35,9 +41,7 @@ Public Class MRTTests
 
     <Fact>
     Public Sub ModeDialogWritesTheChosenModeOnlyOnOK()
-        RdbMRT1 = False
-        RdbMRT2 = True
-        RdbMRT3 = False
+        Rezim(2)
         Using Dlg As New FrmStanMRT
             Dlg.Show()
             Assert.True(Dlg.RdbMRT2.Checked)
@@ -59,9 +63,7 @@ Public Class MRTTests
 
     <Fact>
     Public Sub InMode1TheMrtFollowsTheAirTemperature()
-        RdbMRT1 = True
-        RdbMRT2 = False
-        RdbMRT3 = False
+        Rezim(1)
         Using Frm As New FrmVypocet
             Frm.TxtTA.Text = "22"
             Assert.Equal("22", Frm.TxtMRT.Text)
@@ -104,9 +106,7 @@ Public Class MRTTests
     <Fact>
     Public Sub CalculationInMode3ShowsTheAsymmetryAndItsCategory()
         VychoziMistnost()
-        RdbMRT1 = False
-        RdbMRT2 = False
-        RdbMRT3 = True
+        Rezim(3)
         Smer(1)
         Povrch(True, False, False, False)
         Using Frm As New FrmVypocet
@@ -135,11 +135,7 @@ Public Class MRTTests
         ' The point in the middle of the room, so a cooler surface makes the two sides differ only
         ' in the direction that faces it. Ts1 left, Ts2 right, Ts3 front, Ts4 back, Ts5 floor,
         ' Ts6 ceiling.
-        L = 5
-        B = 4
-        H = 3
-        Y = 2.5
-        X = 2
+        VychoziMistnost()
         Z = 1.5
         Dim Dvojice()() As Integer = {New Integer() {5, 6}, New Integer() {1, 2}, New Integer() {3, 4}}
         For Cislo = 1 To 3
