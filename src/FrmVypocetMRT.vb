@@ -62,7 +62,7 @@ Public Class FrmVypocetMRT
 
     ''' <summary>
     ''' Runs on every edit, so an emptied or partly typed value lands in the Catch and is replaced
-    ''' at once.
+    ''' at once, unless the room size is not a number either.
     ''' </summary>
     Private Sub TxtY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtY.TextChanged
         KontrolaY()
@@ -86,7 +86,7 @@ Public Class FrmVypocetMRT
             End If
         Catch
             MessageBox.Show("Musíte zadávat platné hodnoty!", "Chyba zadání", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TxtX.Text = TxtB.Text / 2
+            If IsNumeric(TxtB.Text) Then TxtX.Text = TxtB.Text / 2
             Return
         End Try
     End Sub
@@ -100,7 +100,7 @@ Public Class FrmVypocetMRT
             End If
         Catch
             MessageBox.Show("Musíte zadávat platné hodnoty!", "Chyba zadání", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TxtY.Text = TxtL.Text / 2
+            If IsNumeric(TxtL.Text) Then TxtY.Text = TxtL.Text / 2
             Return
         End Try
     End Sub

@@ -39,6 +39,22 @@ Public Class MRTTests
         RdbDefOTStena = OTStena
     End Sub
 
+    ' Runs the action while a timer answers OK to each message box that it shows.
+    Private Sub PotvrzujZpravy(ByVal Akce As Action)
+        Using Casovac As New Timer With {.Interval = 50}
+            AddHandler Casovac.Tick, Sub()
+                                         For Each Okno As Form In Application.OpenForms
+                                             If Okno.Modal Then
+                                                 Okno.DialogResult = DialogResult.OK
+                                                 Exit For
+                                             End If
+                                         Next
+                                     End Sub
+            Casovac.Start()
+            Akce()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ModeDialogWritesTheChosenModeOnlyOnOK()
         Rezim(2)
@@ -86,6 +102,19 @@ Public Class MRTTests
             Next
             Okno.BtnOK.PerformClick()
             Assert.Equal(20, MRTcalc, 3)
+
+            ' A room size that is no number: the position checks show their message and keep the
+            ' typed position, and OK then leaves the window open.
+            Okno.TxtB.Text = "4m"
+            Okno.TxtL.Text = "5m"
+            Okno.DialogResult = DialogResult.None
+            PotvrzujZpravy(Sub()
+                               Okno.TxtX.Text = "3"
+                               Okno.TxtY.Text = "3"
+                               Okno.BtnOK.PerformClick()
+                           End Sub)
+            Assert.Equal({"3", "3"}, {Okno.TxtX.Text, Okno.TxtY.Text})
+            Assert.Equal(DialogResult.None, Okno.DialogResult)
         End Using
     End Sub
 
