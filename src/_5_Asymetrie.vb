@@ -508,27 +508,27 @@ Module _5_Asymetrie
 
                 If RdbDefCHStrop Then
                     If Dtpr < 14 Then KategorieDtpr = "A,B"
-                    If Dtpr > 14 And Dtpr < 18 Then KategorieDtpr = "C"
-                    If Dtpr > 18 Then KategorieDtpr = "XXX"
+                    If Dtpr >= 14 And Dtpr < 18 Then KategorieDtpr = "C"
+                    If Dtpr >= 18 Then KategorieDtpr = "XXX"
                 End If
 
                 If RdbDefCHStena Then
                     If Dtpr < 10 Then KategorieDtpr = "A,B"
-                    If Dtpr > 10 And Dtpr < 13 Then KategorieDtpr = "C"
-                    If Dtpr > 13 Then KategorieDtpr = "XXX"
+                    If Dtpr >= 10 And Dtpr < 13 Then KategorieDtpr = "C"
+                    If Dtpr >= 13 Then KategorieDtpr = "XXX"
                 End If
 
                 If RdbDefOTStrop Then
                     If Dtpr < 5 Then KategorieDtpr = "A,B"
-                    If Dtpr > 5 And Dtpr < 7 Then KategorieDtpr = "C"
-                    If Dtpr > 7 Then KategorieDtpr = "XXX"
+                    If Dtpr >= 5 And Dtpr < 7 Then KategorieDtpr = "C"
+                    If Dtpr >= 7 Then KategorieDtpr = "XXX"
 
                 End If
 
                 If RdbDefOTStena Then
                     If Dtpr < 23 Then KategorieDtpr = "A,B"
-                    If Dtpr > 23 And Dtpr < 35 Then KategorieDtpr = "C"
-                    If Dtpr > 35 Then KategorieDtpr = "XXX"
+                    If Dtpr >= 23 And Dtpr < 35 Then KategorieDtpr = "C"
+                    If Dtpr >= 35 Then KategorieDtpr = "XXX"
                 End If
 
     End Sub
