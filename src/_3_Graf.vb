@@ -14,5 +14,8 @@ Module _3_Graf
         ' 40 pixels per PMV unit from -3 at x 0; ticks mark -2 to +2, and PMV 0.5 lands at 140.
         Grafx = (PMV + 3) * 40
         G.DrawLine(penPMV, Grafx, 0, Grafx, 16)
+        penPMV.Dispose()
+        penOsa.Dispose()
+        G.Dispose()
     End Sub
 End Module
