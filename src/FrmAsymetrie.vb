@@ -18,7 +18,7 @@ Public Class FrmAsymetrie
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub FrmStanMRT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmAsymetrie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Checking a button unchecks its group mates, so the last true flag assigned wins; if all
         ' are false, no button stays checked.
