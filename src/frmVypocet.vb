@@ -24,8 +24,8 @@ Public Class FrmVypocet
         Me.Visible = False
         ' The intro window is modal, so the defaults below are set only after it closes; the main
         ' form is hidden while it shows.
-        Dim UvodnoKno As New FrmUvod
-        UvodnoKno.ShowDialog()
+        Dim UvodniOkno As New FrmUvod
+        UvodniOkno.ShowDialog()
 
 
         StatusBarPanel1.Text = "Stanovení MRT: Přímé zadání"
