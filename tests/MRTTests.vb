@@ -20,7 +20,8 @@ Public Class MRTTests
         Ts6 = 18
     End Sub
 
-    Private Sub Rezim(ByVal Cislo As Integer)
+    ' Sets the MRT mode flags as the mode dialog's OK does; VypocetTests uses it too.
+    Friend Shared Sub Rezim(ByVal Cislo As Integer)
         RdbMRT1 = (Cislo = 1)
         RdbMRT2 = (Cislo = 2)
         RdbMRT3 = (Cislo = 3)

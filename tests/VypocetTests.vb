@@ -5,12 +5,6 @@
 ''' </summary>
 Public Class VypocetTests
 
-    Private Sub PrimeZadaniMRT()
-        RdbMRT1 = False
-        RdbMRT2 = True
-        RdbMRT3 = False
-    End Sub
-
     <Fact>
     Public Sub ProgramStartsWithTheMainWindowAndTheIntroClosesOnOK()
         Assert.Equal(GetType(FrmVypocet), GetType(FrmVypocet).Assembly.EntryPoint.DeclaringType)
@@ -22,7 +16,7 @@ Public Class VypocetTests
 
     <Fact>
     Public Sub CalculationFillsAllResults()
-        PrimeZadaniMRT()
+        MRTTests.Rezim(2)
         Using Frm As New FrmVypocet
             Frm.Vypocet()
             Assert.Equal("27", Frm.TxtTo.Text)
@@ -40,7 +34,7 @@ Public Class VypocetTests
 
     <Fact>
     Public Sub EmptyFieldMakesTheCalculationFail()
-        PrimeZadaniMRT()
+        MRTTests.Rezim(2)
         Using Frm As New FrmVypocet
             Frm.TxtRH.Text = ""
             Assert.ThrowsAny(Of Exception)(Sub() Frm.Vypocet())
@@ -77,7 +71,7 @@ Public Class VypocetTests
 
     <Fact>
     Public Sub DraughtRateIsZeroBelowFiveCentimetresPerSecond()
-        PrimeZadaniMRT()
+        MRTTests.Rezim(2)
         Using Frm As New FrmVypocet
             Frm.TxtVEL.Text = "0,04"
             Frm.Vypocet()
